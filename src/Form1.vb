@@ -60,7 +60,7 @@ Public Class Form1
     ''' </summary>
     Private Sub HledaniSlov()
         Dim sr As StreamReader
-        sr = New StreamReader("slovnik.txt")
+        sr = New StreamReader(My.Application.Info.DirectoryPath & "\slovnik.txt")
         While Not sr.EndOfStream
             SouhlasnychPismen = 0
             Slovo = sr.ReadLine
@@ -118,7 +118,7 @@ Public Class Form1
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         Dim sr As StreamReader
-        sr = New StreamReader("slovnik.txt")
+        sr = New StreamReader(My.Application.Info.DirectoryPath & "\slovnik.txt")
         PocetSlovVeSlovniku = 0
         ' Every line counts as a word, including empty ones.
         While Not sr.EndOfStream
@@ -131,13 +131,14 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The whole dictionary is read into memory, trimmed line by line, because the file is
-        ' rewritten from this array. The bound 2^18 gives 262145 slots.
+        ' rewritten from this array. It starts with 262145 slots and doubles when full.
         Dim Slova(2 ^ 18) As String
         Dim sr As StreamReader
         Dim sw As StreamWriter
         PocetSlovVeSlovniku = 0
-        sr = New StreamReader("slovnik.txt")
+        sr = New StreamReader(My.Application.Info.DirectoryPath & "\slovnik.txt")
         While Not sr.EndOfStream
+            If PocetSlovVeSlovniku > UBound(Slova) Then ReDim Preserve Slova(2 * PocetSlovVeSlovniku)
             Slova(PocetSlovVeSlovniku) = sr.ReadLine.Trim
             PocetSlovVeSlovniku = PocetSlovVeSlovniku + 1
         End While
@@ -153,7 +154,7 @@ Public Class Form1
             End If
         Next
         ' The file is rewritten in full with the new word appended last.
-        sw = New StreamWriter("slovnik.txt")
+        sw = New StreamWriter(My.Application.Info.DirectoryPath & "\slovnik.txt")
         For i = 0 To PocetSlovVeSlovniku - 1
             sw.WriteLine(Slova(i))
         Next
@@ -191,13 +192,14 @@ Konec:
         Dim Kontrola As Boolean
         PocetSlovVeSlovniku = 0
         Kontrola = False
-        sr = New StreamReader("slovnik.txt")
+        sr = New StreamReader(My.Application.Info.DirectoryPath & "\slovnik.txt")
         While Not sr.EndOfStream
+            If PocetSlovVeSlovniku > UBound(Slova) Then ReDim Preserve Slova(2 * PocetSlovVeSlovniku)
             Slova(PocetSlovVeSlovniku) = sr.ReadLine.Trim
             PocetSlovVeSlovniku = PocetSlovVeSlovniku + 1
         End While
         sr.Close()
-        sw = New StreamWriter("slovnik.txt")
+        sw = New StreamWriter(My.Application.Info.DirectoryPath & "\slovnik.txt")
         For i = 0 To PocetSlovVeSlovniku - 1
             ' Every line equal to the word is dropped, so duplicates are removed together.
             ' Kontrola records whether anything was removed.

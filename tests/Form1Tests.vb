@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 Public Class Form1Tests
-    ' Form1_Load looks for slovnik.txt next to the program, the buttons read it from the working directory.
+    ' Form1 keeps slovnik.txt next to the program; the tests read it there as the working directory.
     Private Shared Function OpenForm(ParamArray words As String()) As Form1
         Directory.SetCurrentDirectory(Path.GetDirectoryName(GetType(Form1).Assembly.Location))
         File.WriteAllLines("slovnik.txt", words)
@@ -15,6 +15,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub FindsTheWordsThatTheLettersSpell()
         Using form = OpenForm("auto", "ta", "tata", "automat", "kolo")
+            ' Started from another folder, the program still reads the dictionary beside it.
+            Directory.SetCurrentDirectory(Path.GetTempPath())
             form.TextBox2.Text = "pes"
             form.TextBox1.Text = " AUTO "
             form.Button1.PerformClick()
@@ -38,9 +40,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub AddsANewWordAsTheLastLine()
         Using form = OpenForm("auto", "kolo")
+            Dim folder = Directory.GetCurrentDirectory()
+            Directory.SetCurrentDirectory(Path.GetTempPath())
             form.TextBox2.Text = " Pes "
             form.Button2.PerformClick()
-            Assert.Equal({"auto", "kolo", "pes"}, File.ReadAllLines("slovnik.txt"))
+            Assert.Equal({"auto", "kolo", "pes"}, File.ReadAllLines(Path.Combine(folder, "slovnik.txt")))
             Assert.Equal("Slovo (uloženo):", form.Label1.Text)
         End Using
     End Sub
